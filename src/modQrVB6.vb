@@ -1,9 +1,7 @@
 Public Class QrClass_DotNet
 
     Public Function QrEncDec(ByVal ztextToEncrypt As String, ByVal zkey As String) As String
-        Dim Result As String = XOREncDec(ztextToEncrypt, zkey)
-
-        Return Result
+        Return XOREncDec(ztextToEncrypt, zkey)
     End Function
 
 End Class
@@ -22,8 +20,6 @@ End Class
     End Sub
 
     Public Function QrEncDec(ByVal ztextToEncrypt As String, ByVal zkey As String) As String
-        Dim Result As String = XOREncDec(ztextToEncrypt, zkey)
-
-        Return Result
+        Return XOREncDec(ztextToEncrypt, zkey)
     End Function
 End Class
