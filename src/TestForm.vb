@@ -6,7 +6,7 @@ Friend Class TestForm
 
         Dim encoder As New QrClass_Vb6
 
-        TextBox1.Text = encoder.QrEncDec(qrText, qrKey).ToString
+        TextBox1.Text = encoder.QrEncDec(qrText, qrKey)
 
     End Sub
 
